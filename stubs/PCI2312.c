@@ -17,10 +17,17 @@ static int is_open(int hDevice)
     return opened && hDevice == HANDLE;
 }
 
+/* Opens the card file in the given mode; NULL when PCI2312_CARD names none or it can't be opened. */
+static FILE *open_card(const char *mode)
+{
+    const char *path = getenv("PCI2312_CARD");
+    return path == NULL ? NULL : fopen(path, mode);
+}
+
 /* Reads the card file's first line (the inputs) into line, without its line end; 0 when it can't. */
 static int read_inputs(char *line, size_t size)
 {
-    FILE *card = fopen(getenv("PCI2312_CARD"), "r");
+    FILE *card = open_card("r");
     if (card == NULL)
         return 0;
     if (fgets(line, (int)size, card) == NULL)
@@ -32,9 +39,8 @@ static int read_inputs(char *line, size_t size)
 
 int PCI2312_CreateDevice(int DeviceID)
 {
-    const char *path = getenv("PCI2312_CARD");
     FILE *card;
-    if (DeviceID != 0 || path == NULL || (card = fopen(path, "r")) == NULL)
+    if (DeviceID != 0 || (card = open_card("r")) == NULL)
         return -1;
     fclose(card);
     opened = 1;
@@ -52,11 +58,12 @@ int PCI2312_ReleaseDevice(int hDevice)
 int PCI2312_GetDeviceDI(int hDevice, unsigned char *bDISts)
 {
     char line[256];
-    size_t n;
+    size_t n, length;
     if (!is_open(hDevice) || !read_inputs(line, sizeof line))
         return 0;
+    length = strlen(line);
     for (n = 0; n < CHANNELS; n++)
-        bDISts[n] = n < strlen(line) && line[n] == '1';
+        bDISts[n] = n < length && line[n] == '1';
     return 1;
 }
 
@@ -65,7 +72,7 @@ int PCI2312_SetDeviceDO(int hDevice, unsigned char *bDOSts)
     char line[256];
     FILE *card;
     size_t n;
-    if (!is_open(hDevice) || !read_inputs(line, sizeof line) || (card = fopen(getenv("PCI2312_CARD"), "w")) == NULL)
+    if (!is_open(hDevice) || !read_inputs(line, sizeof line) || (card = open_card("w")) == NULL)
         return 0;
     fprintf(card, "%s\n", line);
     for (n = 0; n < CHANNELS; n++)
