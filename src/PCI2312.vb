@@ -38,7 +38,7 @@ Module PCI2312
     '读取DI状态
     Public Declare Function PCI2312_GetDeviceDI Lib "PCI2312" (ByVal hDevice As Integer, ByRef bDISts As Byte) As Boolean
     '初始化事件中断
-    Public Declare Function PCI2312_InitDeviceInt Lib "PCI2312" (ByVal hDevice As Integer, ByVal hEventInt As Byte) As Boolean
+    Public Declare Function PCI2312_InitDeviceInt Lib "PCI2312" (ByVal hDevice As Integer, ByVal hEventInt As Integer) As Boolean
     '获取事件计数
     Public Declare Function PCI2312_GetDeviceIntCount Lib "PCI2312" (ByVal hDevice As Integer) As Integer
     '销毁事件中断
@@ -76,7 +76,7 @@ Module PCI2312
     '销毁事件
     Public Declare Function PCI2312_ReleaseSystemEvent Lib "PCI2312" (ByVal hEvent As Integer) As Boolean
     '创建VB线程
-    Public Declare Function PCI2312_CreateVBThread Lib "PCI2312" (ByVal hThread As Integer, ByRef StartThread As Integer) As Boolean
+    Public Declare Function PCI2312_CreateVBThread Lib "PCI2312" (ByRef hThread As Integer, ByVal StartThread As Integer) As Boolean
     '终止VB线程
     Public Declare Function PCI2312_TerminateVBThread Lib "PCI2312" (ByVal hThreadHandle As Integer) As Boolean
 
