@@ -35,7 +35,7 @@ Partial Class Form1
         Me.Button_DO4 = New System.Windows.Forms.Button()
         Me.Button_DO5 = New System.Windows.Forms.Button()
         Me.Button_DO6 = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button_DO0 = New System.Windows.Forms.Button()
         Me.Button_DI1 = New System.Windows.Forms.Button()
         Me.Button_DI2 = New System.Windows.Forms.Button()
         Me.Button_DI3 = New System.Windows.Forms.Button()
@@ -75,7 +75,7 @@ Partial Class Form1
         Me.GroupBox_DO0.Controls.Add(Me.Button_DO4)
         Me.GroupBox_DO0.Controls.Add(Me.Button_DO5)
         Me.GroupBox_DO0.Controls.Add(Me.Button_DO6)
-        Me.GroupBox_DO0.Controls.Add(Me.Button1)
+        Me.GroupBox_DO0.Controls.Add(Me.Button_DO0)
         Me.GroupBox_DO0.Location = New System.Drawing.Point(16, 16)
         Me.GroupBox_DO0.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.GroupBox_DO0.Name = "GroupBox_DO0"
@@ -235,15 +235,15 @@ Partial Class Form1
         Me.Button_DO6.Text = "DO6[OFF]"
         Me.Button_DO6.UseVisualStyleBackColor = True
         '
-        'Button1
+        'Button_DO0
         '
-        Me.Button1.Location = New System.Drawing.Point(35, 28)
-        Me.Button1.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(100, 31)
-        Me.Button1.TabIndex = 0
-        Me.Button1.Text = "DO0[OFF]"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.Button_DO0.Location = New System.Drawing.Point(35, 28)
+        Me.Button_DO0.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.Button_DO0.Name = "Button_DO0"
+        Me.Button_DO0.Size = New System.Drawing.Size(100, 31)
+        Me.Button_DO0.TabIndex = 0
+        Me.Button_DO0.Text = "DO0[OFF]"
+        Me.Button_DO0.UseVisualStyleBackColor = True
         '
         'Button_DI1
         '
@@ -462,7 +462,7 @@ Partial Class Form1
 
     End Sub
     Friend WithEvents GroupBox_DO0 As System.Windows.Forms.GroupBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button_DO0 As System.Windows.Forms.Button
     Friend WithEvents Button_DO7 As System.Windows.Forms.Button
     Friend WithEvents Button_DO1 As System.Windows.Forms.Button
     Friend WithEvents Button_DO2 As System.Windows.Forms.Button

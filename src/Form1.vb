@@ -166,17 +166,14 @@ Public Class Form1
     End Sub
 
 
-    ''' <summary>
-    ''' Button1 is the DO0 button, so its label text and its state slot are both channel 0.
-    ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button_DO0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_DO0.Click
         ' The state and label are flipped before the card is written. If the write fails, both
         ' already show the new state, and the next click flips them back.
         If (bDOSts(0) = 1) Then
-            Button1.Text = "DO0[OFF]"
+            Button_DO0.Text = "DO0[OFF]"
             bDOSts(0) = 0
         Else
-            Button1.Text = "DO0[ON]"
+            Button_DO0.Text = "DO0[ON]"
             bDOSts(0) = 1
         End If
 

@@ -83,7 +83,7 @@ Public Class Form1Tests
         Dim form = StartProgram()
         form.Show()
         For n = 0 To 15
-            Dim name = If(n = 0, "Button1", $"Button_DO{n}")
+            Dim name = $"Button_DO{n}"
             Click(form, name)
             Assert.Equal($"DO{n}[ON]", Label(form, name))
             Assert.Equal({"1111111111111111", New String("1"c, n + 1) & New String("0"c, 15 - n)}, File.ReadAllLines(cardFile))
