@@ -19,7 +19,7 @@ Partial Class Form1
     '不要使用代码编辑器修改它。
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.GroupBox_DO0 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox_DO = New System.Windows.Forms.GroupBox()
         Me.Button_DO15 = New System.Windows.Forms.Button()
         Me.Button_DO9 = New System.Windows.Forms.Button()
         Me.Button_DO10 = New System.Windows.Forms.Button()
@@ -42,7 +42,7 @@ Partial Class Form1
         Me.Button_DI0 = New System.Windows.Forms.Button()
         Me.Button_DI4 = New System.Windows.Forms.Button()
         Me.Button_DI7 = New System.Windows.Forms.Button()
-        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.GroupBox_DI = New System.Windows.Forms.GroupBox()
         Me.Button_DI15 = New System.Windows.Forms.Button()
         Me.Button_DI9 = New System.Windows.Forms.Button()
         Me.Button_DI10 = New System.Windows.Forms.Button()
@@ -54,36 +54,36 @@ Partial Class Form1
         Me.Button_DI5 = New System.Windows.Forms.Button()
         Me.Button_DI6 = New System.Windows.Forms.Button()
         Me.Button_ReadDI = New System.Windows.Forms.Button()
-        Me.GroupBox_DO0.SuspendLayout()
-        Me.GroupBox1.SuspendLayout()
+        Me.GroupBox_DO.SuspendLayout()
+        Me.GroupBox_DI.SuspendLayout()
         Me.SuspendLayout()
         '
-        'GroupBox_DO0
+        'GroupBox_DO
         '
-        Me.GroupBox_DO0.Controls.Add(Me.Button_DO15)
-        Me.GroupBox_DO0.Controls.Add(Me.Button_DO9)
-        Me.GroupBox_DO0.Controls.Add(Me.Button_DO10)
-        Me.GroupBox_DO0.Controls.Add(Me.Button_DO11)
-        Me.GroupBox_DO0.Controls.Add(Me.Button_DO12)
-        Me.GroupBox_DO0.Controls.Add(Me.Button_DO13)
-        Me.GroupBox_DO0.Controls.Add(Me.Button_DO14)
-        Me.GroupBox_DO0.Controls.Add(Me.Button_DO8)
-        Me.GroupBox_DO0.Controls.Add(Me.Button_DO7)
-        Me.GroupBox_DO0.Controls.Add(Me.Button_DO1)
-        Me.GroupBox_DO0.Controls.Add(Me.Button_DO2)
-        Me.GroupBox_DO0.Controls.Add(Me.Button_DO3)
-        Me.GroupBox_DO0.Controls.Add(Me.Button_DO4)
-        Me.GroupBox_DO0.Controls.Add(Me.Button_DO5)
-        Me.GroupBox_DO0.Controls.Add(Me.Button_DO6)
-        Me.GroupBox_DO0.Controls.Add(Me.Button_DO0)
-        Me.GroupBox_DO0.Location = New System.Drawing.Point(16, 16)
-        Me.GroupBox_DO0.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
-        Me.GroupBox_DO0.Name = "GroupBox_DO0"
-        Me.GroupBox_DO0.Padding = New System.Windows.Forms.Padding(4, 4, 4, 4)
-        Me.GroupBox_DO0.Size = New System.Drawing.Size(287, 431)
-        Me.GroupBox_DO0.TabIndex = 0
-        Me.GroupBox_DO0.TabStop = False
-        Me.GroupBox_DO0.Text = "DO"
+        Me.GroupBox_DO.Controls.Add(Me.Button_DO15)
+        Me.GroupBox_DO.Controls.Add(Me.Button_DO9)
+        Me.GroupBox_DO.Controls.Add(Me.Button_DO10)
+        Me.GroupBox_DO.Controls.Add(Me.Button_DO11)
+        Me.GroupBox_DO.Controls.Add(Me.Button_DO12)
+        Me.GroupBox_DO.Controls.Add(Me.Button_DO13)
+        Me.GroupBox_DO.Controls.Add(Me.Button_DO14)
+        Me.GroupBox_DO.Controls.Add(Me.Button_DO8)
+        Me.GroupBox_DO.Controls.Add(Me.Button_DO7)
+        Me.GroupBox_DO.Controls.Add(Me.Button_DO1)
+        Me.GroupBox_DO.Controls.Add(Me.Button_DO2)
+        Me.GroupBox_DO.Controls.Add(Me.Button_DO3)
+        Me.GroupBox_DO.Controls.Add(Me.Button_DO4)
+        Me.GroupBox_DO.Controls.Add(Me.Button_DO5)
+        Me.GroupBox_DO.Controls.Add(Me.Button_DO6)
+        Me.GroupBox_DO.Controls.Add(Me.Button_DO0)
+        Me.GroupBox_DO.Location = New System.Drawing.Point(16, 16)
+        Me.GroupBox_DO.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.GroupBox_DO.Name = "GroupBox_DO"
+        Me.GroupBox_DO.Padding = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.GroupBox_DO.Size = New System.Drawing.Size(287, 431)
+        Me.GroupBox_DO.TabIndex = 0
+        Me.GroupBox_DO.TabStop = False
+        Me.GroupBox_DO.Text = "DO"
         '
         'Button_DO15
         '
@@ -305,32 +305,32 @@ Partial Class Form1
         Me.Button_DI7.Text = "DI7[OFF]"
         Me.Button_DI7.UseVisualStyleBackColor = True
         '
-        'GroupBox1
+        'GroupBox_DI
         '
-        Me.GroupBox1.Controls.Add(Me.Button_DI15)
-        Me.GroupBox1.Controls.Add(Me.Button_DI9)
-        Me.GroupBox1.Controls.Add(Me.Button_DI10)
-        Me.GroupBox1.Controls.Add(Me.Button_DI11)
-        Me.GroupBox1.Controls.Add(Me.Button_DI12)
-        Me.GroupBox1.Controls.Add(Me.Button_DI13)
-        Me.GroupBox1.Controls.Add(Me.Button_DI14)
-        Me.GroupBox1.Controls.Add(Me.Button_DI8)
-        Me.GroupBox1.Controls.Add(Me.Button_DI7)
-        Me.GroupBox1.Controls.Add(Me.Button_DI1)
-        Me.GroupBox1.Controls.Add(Me.Button_DI2)
-        Me.GroupBox1.Controls.Add(Me.Button_DI3)
-        Me.GroupBox1.Controls.Add(Me.Button_DI4)
-        Me.GroupBox1.Controls.Add(Me.Button_DI5)
-        Me.GroupBox1.Controls.Add(Me.Button_DI6)
-        Me.GroupBox1.Controls.Add(Me.Button_DI0)
-        Me.GroupBox1.Location = New System.Drawing.Point(331, 16)
-        Me.GroupBox1.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
-        Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Padding = New System.Windows.Forms.Padding(4, 4, 4, 4)
-        Me.GroupBox1.Size = New System.Drawing.Size(296, 431)
-        Me.GroupBox1.TabIndex = 8
-        Me.GroupBox1.TabStop = False
-        Me.GroupBox1.Text = "DI"
+        Me.GroupBox_DI.Controls.Add(Me.Button_DI15)
+        Me.GroupBox_DI.Controls.Add(Me.Button_DI9)
+        Me.GroupBox_DI.Controls.Add(Me.Button_DI10)
+        Me.GroupBox_DI.Controls.Add(Me.Button_DI11)
+        Me.GroupBox_DI.Controls.Add(Me.Button_DI12)
+        Me.GroupBox_DI.Controls.Add(Me.Button_DI13)
+        Me.GroupBox_DI.Controls.Add(Me.Button_DI14)
+        Me.GroupBox_DI.Controls.Add(Me.Button_DI8)
+        Me.GroupBox_DI.Controls.Add(Me.Button_DI7)
+        Me.GroupBox_DI.Controls.Add(Me.Button_DI1)
+        Me.GroupBox_DI.Controls.Add(Me.Button_DI2)
+        Me.GroupBox_DI.Controls.Add(Me.Button_DI3)
+        Me.GroupBox_DI.Controls.Add(Me.Button_DI4)
+        Me.GroupBox_DI.Controls.Add(Me.Button_DI5)
+        Me.GroupBox_DI.Controls.Add(Me.Button_DI6)
+        Me.GroupBox_DI.Controls.Add(Me.Button_DI0)
+        Me.GroupBox_DI.Location = New System.Drawing.Point(331, 16)
+        Me.GroupBox_DI.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.GroupBox_DI.Name = "GroupBox_DI"
+        Me.GroupBox_DI.Padding = New System.Windows.Forms.Padding(4, 4, 4, 4)
+        Me.GroupBox_DI.Size = New System.Drawing.Size(296, 431)
+        Me.GroupBox_DI.TabIndex = 8
+        Me.GroupBox_DI.TabStop = False
+        Me.GroupBox_DI.Text = "DI"
         '
         'Button_DI15
         '
@@ -448,20 +448,20 @@ Partial Class Form1
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(667, 503)
         Me.Controls.Add(Me.Button_ReadDI)
-        Me.Controls.Add(Me.GroupBox1)
-        Me.Controls.Add(Me.GroupBox_DO0)
+        Me.Controls.Add(Me.GroupBox_DI)
+        Me.Controls.Add(Me.GroupBox_DO)
         Me.Font = New System.Drawing.Font("MS Reference Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Margin = New System.Windows.Forms.Padding(4, 4, 4, 4)
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "Form1"
         Me.Text = "PCI2312_DIO"
-        Me.GroupBox_DO0.ResumeLayout(False)
-        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox_DO.ResumeLayout(False)
+        Me.GroupBox_DI.ResumeLayout(False)
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents GroupBox_DO0 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox_DO As System.Windows.Forms.GroupBox
     Friend WithEvents Button_DO0 As System.Windows.Forms.Button
     Friend WithEvents Button_DO7 As System.Windows.Forms.Button
     Friend WithEvents Button_DO1 As System.Windows.Forms.Button
@@ -476,7 +476,7 @@ Partial Class Form1
     Friend WithEvents Button_DI0 As System.Windows.Forms.Button
     Friend WithEvents Button_DI4 As System.Windows.Forms.Button
     Friend WithEvents Button_DI7 As System.Windows.Forms.Button
-    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox_DI As System.Windows.Forms.GroupBox
     Friend WithEvents Button_DI5 As System.Windows.Forms.Button
     Friend WithEvents Button_DI6 As System.Windows.Forms.Button
     Friend WithEvents Button_ReadDI As System.Windows.Forms.Button
