@@ -66,7 +66,7 @@ Module PCI2312
     '获取文件长度
     Public Declare Function PCI2312_GetFileLength Lib "PCI2312" (ByVal hFileObject As Integer) As Integer
     '设置文件偏移
-    Public Declare Function PCI2312_SetFileOffset Lib "PCI2312" (ByVal hFileObject As Integer, ByVal nOffsetBytesint32 As Integer) As Boolean
+    Public Declare Function PCI2312_SetFileOffset Lib "PCI2312" (ByVal hFileObject As Integer, ByVal nOffsetBytes As Integer) As Boolean
     '销毁文件
     Public Declare Function PCI2312_ReleaseFile Lib "PCI2312" (ByVal hFileObject As Integer) As Boolean
     '获取未占用的磁盘空间
